@@ -1,0 +1,3 @@
+Public Class frm_About
+
+End Class
