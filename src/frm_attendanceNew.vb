@@ -46,7 +46,7 @@ Public Class frm_attendanceNew
             .Parity = System.IO.Ports.Parity.None
             .StopBits = System.IO.Ports.StopBits.One
             .DataBits = 8
-            .Handshake = Ports.Handshake.RequestToSend
+            .Handshake = IO.Ports.Handshake.RequestToSend
             .RtsEnable = True
             .ReceivedBytesThreshold = 1
             .NewLine = vbCrLf
@@ -102,7 +102,7 @@ Public Class frm_attendanceNew
                 ' yyyy-MM-dd HH:mm:ss, as the insert below writes it.
                 DataParameter(da, "@date_time", "%" & Date.Now.ToString("yyyy-MM-dd") & "%")
                 da.Fill(ds)
-                For x = 0 To ds.Tables(0).Rows.Count - 1
+                For x As Integer = 0 To ds.Tables(0).Rows.Count - 1
                     Dim item As New ListViewItem
                     item.Text = ds.Tables(0).Rows(x)(0)
                     item.SubItems.Add(ds.Tables(0).Rows(x)(1).ToString) ' display the date property in the string format

@@ -1,0 +1,96 @@
+Imports System.Reflection
+Imports System.Threading
+Imports MySql.Data.MySqlClient
+Imports AttendanceRFIDSMS.My
+
+''' <summary>
+''' Runs the program's forms on one STA thread with a message loop, answers its message boxes and
+''' keeps their text, and resets attendancedb from the schema the program ships.
+''' </summary>
+Friend Module Ui
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The answer given to the next message boxes; Nothing answers OK or Yes.</summary>
+    Public Answer As DialogResult? = Nothing
+    Private invoker As Control
+
+    Private Sub Start()
+        Dim ready As New ManualResetEvent(False)
+        Dim loopThread As New Thread(
+            Sub()
+                invoker = New Control()
+                invoker.CreateControl()
+                Dim handle = invoker.Handle
+                Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler closer.Tick, AddressOf AnswerMessageBoxes
+                closer.Start()
+                ready.Set()
+                System.Windows.Forms.Application.Run()
+            End Sub)
+        loopThread.SetApartmentState(ApartmentState.STA)
+        loopThread.IsBackground = True
+        loopThread.Start()
+        ready.WaitOne()
+    End Sub
+
+    Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        For Each box In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+            Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
+            SyncLock Messages
+                Messages.Add(CStr(box.GetType().GetField("msgbox_text", fields).GetValue(box)))
+            End SyncLock
+            Dim buttons = CType(box.GetType().GetField("msgbox_buttons", fields).GetValue(box), MessageBoxButtons)
+            box.DialogResult = If(Answer, If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK))
+        Next
+    End Sub
+
+    ''' <summary>Runs the action on the forms' thread and returns once it and its message boxes are done.</summary>
+    Public Function Run(Of T)(action As Func(Of MyProject.MyForms, T)) As T
+        If invoker Is Nothing Then Start()
+        Return CType(invoker.Invoke(New Func(Of T)(Function() action(MyProject.Forms))), T)
+    End Function
+
+    Public Sub Run(action As Action(Of MyProject.MyForms))
+        Run(Function(forms)
+                action(forms)
+                Return True
+            End Function)
+    End Sub
+
+    ''' <summary>Lets the forms' timers run for a while.</summary>
+    Public Sub Wait(milliseconds As Integer)
+        Thread.Sleep(milliseconds)
+        Run(Sub(forms) System.Windows.Forms.Application.DoEvents())
+    End Sub
+
+    Public Function TakeMessages() As List(Of String)
+        SyncLock Messages
+            Dim taken = Messages.ToList()
+            Messages.Clear()
+            Return taken
+        End SyncLock
+    End Function
+
+    ''' <summary>Closes every form and loads the shipped schema with its seed user into an emptied attendancedb.</summary>
+    Public Sub ResetProgram()
+        Run(Sub(forms)
+                For Each open In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+                    open.Dispose()
+                Next
+            End Sub)
+        Using connection As New MySqlConnection("SERVER=localhost;USER ID=root;PASSWORD=;Convert Zero Datetime=True")
+            connection.Open()
+            Dim schema = IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "attendancedb.sql"))
+            Call New MySqlScript(connection, "DROP DATABASE IF EXISTS attendancedb;" & schema).Execute()
+        End Using
+        Answer = Nothing
+        TakeMessages()
+    End Sub
+
+    Public Function Query(sql As String) As DataTable
+        Dim table As New DataTable
+        Using adapter As New MySqlDataAdapter(sql, "SERVER=localhost;USER ID=root;PASSWORD=;DATABASE=attendancedb;Convert Zero Datetime=True")
+            adapter.Fill(table)
+        End Using
+        Return table
+    End Function
+End Module
