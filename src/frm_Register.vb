@@ -1,5 +1,6 @@
 Imports MySql.Data.MySqlClient
 Public Class frm_Register
+    Dim userId As String
     Private Sub frm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
@@ -166,8 +167,8 @@ Public Class frm_Register
             Insert0Update1 = 0
         ElseIf btnAdd.Text = "&Save" Then
             ds = New DataSet
-            Using sda As MySqlDataAdapter = New MySqlDataAdapter("SELECT * FROM registrations WHERE grade=@grade", con)
-                DataParameter(sda, "@grade", txtGrade.Text)
+            Using sda As MySqlDataAdapter = New MySqlDataAdapter("SELECT * FROM registrations WHERE id_no=@id_no", con)
+                DataParameter(sda, "@id_no", txtIDNo.Text)
                 sda.Fill(ds)
             End Using
             If ds.Tables(0).Rows.Count <> 0 Then MsgBox("Information already existed.", MsgBoxStyle.Exclamation, "Existed") : Exit Sub

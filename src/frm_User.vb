@@ -1,5 +1,6 @@
 Imports MySql.Data.MySqlClient
 Public Class frm_User
+    Dim userId As String
     Private Sub frm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape

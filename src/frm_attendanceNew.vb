@@ -242,7 +242,13 @@ Public Class frm_attendanceNew
         End
     End Sub
     Private Sub frm_attendanceNew_Load(sender As Object, e As EventArgs) Handles Me.Load
-
+        Dim AvailablePorts() As String = Split(ModemsConnected, "***")
+        For i As Integer = 0 To AvailablePorts.Length - 2
+            cboSMSCon.Items.Add(AvailablePorts(i))
+        Next
+        cboSMSCon.SelectedIndex = 0
+        lblSMSPort.Text = Trim(Mid(cboSMSCon.Text, 1, 5))
+        serialSMS(lblSMSPort.Text)
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         lblmonth.Text = DateTime.Now.ToString("MMMM")
@@ -256,6 +262,7 @@ Public Class frm_attendanceNew
 
 
     Private Sub btnMinMaxScreen_Click(sender As Object, e As EventArgs) Handles btnMinMaxScreen.Click
+        Me.WindowState = FormWindowState.Minimized
     End Sub
 
 

@@ -150,7 +150,7 @@ Namespace Global.DevComponents.DotNetBar
     Public Class SuperTabControl
         Inherits Panel
         Implements ISupportInitialize
-        Private ReadOnly header As New FlowLayoutPanel With {.Height = 32, .Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right}
+        Private ReadOnly header As New FlowLayoutPanel With {.Height = 32}
         Private _selected As Integer
         Public ReadOnly Property ControlBox As New SuperTabControlBox
         Public ReadOnly Property Tabs As New BaseItemCollection
@@ -160,7 +160,6 @@ Namespace Global.DevComponents.DotNetBar
 
         Public Sub New()
             Padding = New Padding(0, header.Height, 0, 0)
-            header.Width = Width
             Controls.Add(header)
             AddHandler Tabs.Changed, Sub() RefreshTabs()
         End Sub
@@ -191,6 +190,11 @@ Namespace Global.DevComponents.DotNetBar
                 header.Controls.Add(button)
             Next
             header.BringToFront()
+        End Sub
+
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            header.SetBounds(0, 0, Width, header.Height)
+            MyBase.OnLayout(e)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -447,10 +451,10 @@ Namespace Global.DevComponents.Editors.DateTimeAdv
         Implements ISupportInitialize
         Private _value As Date = Date.Today
         Private _customFormat As String = ""
+        Private _format As eDateTimePickerFormat = eDateTimePickerFormat.Short
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public ReadOnly Property ButtonDropDown As New BaseItem
         Public ReadOnly Property MonthCalendar As New MonthCalendarAdv
-        Public Property Format As eDateTimePickerFormat = eDateTimePickerFormat.Short
         Public Property FocusHighlightEnabled As Boolean
         Public Property IsPopupCalendarOpen As Boolean
         Public Property Style As eDotNetBarStyle
@@ -474,6 +478,16 @@ Namespace Global.DevComponents.Editors.DateTimeAdv
             End Set
         End Property
 
+        Public Property Format As eDateTimePickerFormat
+            Get
+                Return _format
+            End Get
+            Set(value As eDateTimePickerFormat)
+                _format = value
+                Me.Value = _value
+            End Set
+        End Property
+
         Public Property Value As Date
             Get
                 Dim typed As Date
@@ -482,7 +496,7 @@ Namespace Global.DevComponents.Editors.DateTimeAdv
             End Get
             Set(value As Date)
                 _value = value
-                MyBase.Text = If(Format = eDateTimePickerFormat.Custom AndAlso _customFormat <> "", value.ToString(_customFormat), value.ToShortDateString())
+                MyBase.Text = If(_format = eDateTimePickerFormat.Custom AndAlso _customFormat <> "", value.ToString(_customFormat), value.ToShortDateString())
             End Set
         End Property
 

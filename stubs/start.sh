@@ -22,6 +22,7 @@ dotnet build "$root/src/AttendanceRFIDSMS.vbproj" -v q -nologo
 grep -q "smtp.attendance-mail.example" /etc/hosts || echo "127.0.0.1 smtp.attendance-mail.example" >> /etc/hosts
 
 mkdir -p "$root/run" && cd "$root/run"
+rm -f COM3 reader /dev/ttyUSB0
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null || true' EXIT
 socat -u PTY,link=COM3,raw,echo=0 OPEN:modem.log,creat,append & pids+=($!)

@@ -12,8 +12,11 @@ Friend Module Ui
     ''' <summary>The answer given to the next message boxes; Nothing answers OK or Yes.</summary>
     Public Answer As DialogResult? = Nothing
     Private invoker As Control
+    Private ReadOnly pending As New Queue(Of Action(Of MyProject.MyForms))
 
     Private Sub Start()
+        ' xunit moves to the test assembly's folder; the stand-ins live where the run started.
+        IO.Directory.SetCurrentDirectory(Environment.GetEnvironmentVariable("PWD"))
         Dim ready As New ManualResetEvent(False)
         Dim loopThread As New Thread(
             Sub()
@@ -32,7 +35,19 @@ Friend Module Ui
         ready.WaitOne()
     End Sub
 
+    ''' <summary>Queues an action to run on the forms' thread while a dialog that Run opens is showing.</summary>
+    Public Sub Later(action As Action(Of MyProject.MyForms))
+        SyncLock pending
+            pending.Enqueue(action)
+        End SyncLock
+    End Sub
+
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        Dim action As Action(Of MyProject.MyForms) = Nothing
+        SyncLock pending
+            If pending.Count > 0 AndAlso System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal) Then action = pending.Dequeue()
+        End SyncLock
+        If action IsNot Nothing Then invoker.BeginInvoke(action, MyProject.Forms)
         For Each box In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
             Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
             SyncLock Messages
@@ -84,6 +99,39 @@ Friend Module Ui
         End Using
         Answer = Nothing
         TakeMessages()
+    End Sub
+
+    ''' <summary>Queues typing a file name into the next open or save file dialog and pressing its button.</summary>
+    Public Sub AnswerFileDialog(fileName As String)
+        Later(Sub(forms)
+                  Dim dialog = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Modal)
+                  Dim all = AllControls(dialog)
+                  all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                  all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+              End Sub)
+    End Sub
+
+    ''' <summary>A control that the form's designer declares Private.</summary>
+    Public Function PrivateControl(form As Form, name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+    Private Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each child As Control In parent.Controls
+            found.Add(child)
+            found.AddRange(AllControls(child))
+        Next
+        Return found
+    End Function
+
+    Public Sub LogIn(name As String, password As String)
+        Run(Sub(forms)
+                forms.frm_UserLogin.Show()
+                forms.frm_UserLogin.txtUsername.Text = name
+                forms.frm_UserLogin.txtPassword.Text = password
+                forms.frm_UserLogin.btnLogin.PerformClick()
+            End Sub)
     End Sub
 
     Public Function Query(sql As String) As DataTable
