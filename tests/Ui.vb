@@ -89,6 +89,15 @@ Friend Module Ui
     Public Sub ResetProgram()
         Run(Sub(forms)
                 For Each open In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+                    ' A kiosk's reader port is no component of the form, so it outlives it unless closed.
+                    For Each field In open.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(f) f.FieldType.Name = "SerialPort")
+                        Dim port As Object = field.GetValue(open)
+                        If port IsNot Nothing AndAlso port.IsOpen Then
+                            port.Close()
+                            ' A closed port's reader thread still waits for one more read: a byte releases it.
+                            If port.PortName = "/dev/ttyUSB0" Then IO.File.WriteAllText("reader", " ") : Thread.Sleep(300)
+                        End If
+                    Next
                     open.Dispose()
                 Next
             End Sub)
@@ -114,6 +123,18 @@ Friend Module Ui
     ''' <summary>A control that the form's designer declares Private.</summary>
     Public Function PrivateControl(form As Form, name As String) As Object
         Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+    ''' <summary>Presses a key on the form, as the keyboard would with KeyPreview.</summary>
+    Public Sub PressKey(form As Form, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>Text the stand-ins wrote into a log of the run folder.</summary>
+    Public Function StandInLog(name As String) As String
+        Using reader As New IO.StreamReader(New IO.FileStream(name, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
     End Function
 
     Private Function AllControls(parent As Control) As List(Of Control)
