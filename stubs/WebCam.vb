@@ -27,9 +27,7 @@ Namespace Global.WebCAM
                 g.Clear(Color.DimGray)
                 g.DrawString("CAMERA" & vbCrLf & Date.Now.ToString("yyyy-MM-dd HH:mm:ss.f"), font, Brushes.White, 4, 4)
             End Using
-            Dim previous = Image
             Image = frame
-            If previous IsNot Nothing Then previous.Dispose()
         End Sub
     End Class
 End Namespace
