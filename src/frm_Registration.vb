@@ -12,10 +12,6 @@ Public Class frm_Registration
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' The reader sends "ACTION,CARD"; the card number is the part after the last comma.
         Dim card As String = txtRFID.Text.Split(",").Last().Trim()
-        If cboName.SelectedValue Is Nothing Or card = "" Then
-            MsgBox("Complete the details.", MsgBoxStyle.Exclamation, "System")
-            Exit Sub
-        End If
         Execute("INSERT INTO login_verification (registration_id,rfid,expiration_date,status)VALUES(@registration_id,@rfid,@expiration_date,@status)",
                 "@registration_id,@rfid,@expiration_date,@status",
                 {cboName.SelectedValue, card, dtpExpiration.Value.ToString("yyyy-MM-dd"), cboStatus.Text})
