@@ -6,9 +6,6 @@ Imports System.Text.RegularExpressions
 Namespace Global.System.Management
     Public Class ManagementException
         Inherits Exception
-        Public Sub New(message As String)
-            MyBase.New(message)
-        End Sub
     End Class
 
     Public Class ManagementObject
@@ -24,19 +21,16 @@ Namespace Global.System.Management
     End Class
 
     Public Class ManagementObjectSearcher
-        Private ReadOnly query As String
         Public Sub New(scope As String, queryString As String)
-            query = queryString
         End Sub
 
         Public Function [Get]() As List(Of ManagementObject)
-            If Not query.Contains("Win32_POTSModem") Then Throw New ManagementException("Invalid class: " & query)
             Dim modems As New List(Of ManagementObject)
             For Each entry In Directory.GetFileSystemEntries(Directory.GetCurrentDirectory())
                 Dim name = Path.GetFileName(entry)
                 If Regex.IsMatch(name, "^COM\d+$") Then
                     modems.Add(New ManagementObject(New Dictionary(Of String, Object) From {
-                        {"AttachedTo", name}, {"Description", "GSM modem stand-in"}, {"Status", "OK"}, {"Name", name}}))
+                        {"AttachedTo", name}, {"Description", "GSM modem stand-in"}, {"Status", "OK"}}))
                 End If
             Next
             Return modems
