@@ -2,6 +2,24 @@
 Partial Class frm_Registration
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -19,6 +37,7 @@ Partial Class frm_Registration
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 18)
+        Me.Label1.Name = "Label1"
         Me.Label1.Text = "Name"
         '
         'cboName
@@ -32,6 +51,7 @@ Partial Class frm_Registration
         '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(12, 53)
+        Me.Label2.Name = "Label2"
         Me.Label2.Text = "RFID"
         '
         'txtRFID
@@ -44,6 +64,7 @@ Partial Class frm_Registration
         '
         Me.Label3.AutoSize = True
         Me.Label3.Location = New System.Drawing.Point(12, 88)
+        Me.Label3.Name = "Label3"
         Me.Label3.Text = "Expiration"
         '
         'dtpExpiration
@@ -58,6 +79,7 @@ Partial Class frm_Registration
         '
         Me.Label4.AutoSize = True
         Me.Label4.Location = New System.Drawing.Point(12, 123)
+        Me.Label4.Name = "Label4"
         Me.Label4.Text = "Status"
         '
         'cboStatus

@@ -1,7 +1,7 @@
 ' Stand-in for the DevComponents DotNetBar control library, which no package registry serves.
 ' Plain WinForms controls with the members this program's forms use: text boxes, combos, check box
-' and date input hold and show their values, SuperTabControl switches its tabs and AnalogClockControl
-' draws its Value. Style-only members are plain properties. No licensing of any kind.
+' and date input hold and show their values, an empty text box or combo shows its watermark, combos
+' draw their items, SuperTabControl switches its tabs and AnalogClockControl draws its Value. Style-only members are plain properties. No licensing of any kind.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports DevComponents.DotNetBar
@@ -242,7 +242,7 @@ Namespace Global.DevComponents.DotNetBar.Validator
         Custom
     End Enum
 
-    ''' <summary>Colours the focused control; LicenseKey is a plain property.</summary>
+    ''' <summary>Stands in for the focus highlighter: SetHighlightOnFocus colours nothing; LicenseKey is a plain property.</summary>
     Public Class Highlighter
         Inherits Component
         Public Property CustomHighlightColors As Color()
@@ -286,13 +286,55 @@ Namespace Global.DevComponents.DotNetBar.Controls
         Public Property WatermarkColor As Color
         Public Property WatermarkFont As Font
         Public Property WatermarkText As String = ""
+
+        ' The watermark is drawn over the painted box while Text is empty; Text itself never holds it.
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            If m.Msg = &HF AndAlso TextLength = 0 AndAlso WatermarkText <> "" AndAlso (WatermarkBehavior = eWatermarkBehavior.HideNonEmpty OrElse Not Focused) Then
+                Using g = CreateGraphics()
+                    DrawWatermark(g, WatermarkText, If(WatermarkFont, Font), WatermarkColor, ClientRectangle)
+                End Using
+            End If
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            Invalidate()
+            MyBase.OnTextChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            Invalidate()
+            MyBase.OnGotFocus(e)
+        End Sub
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            Invalidate()
+            MyBase.OnLostFocus(e)
+        End Sub
+
+        Friend Shared Sub DrawWatermark(g As Graphics, text As String, font As Font, colour As Color, bounds As Rectangle)
+            TextRenderer.DrawText(g, text, font, bounds, If(colour.IsEmpty, SystemColors.GrayText, colour), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+        End Sub
     End Class
 
+    ''' <summary>A combo that draws its own items (DrawMode OwnerDrawFixed): each item's text, and the
+    ''' WatermarkText in grey in the box while nothing is chosen.</summary>
     Public Class ComboBoxEx
         Inherits ComboBox
         Public Property FocusHighlightEnabled As Boolean
         Public Property Style As eDotNetBarStyle
         Public Property WatermarkText As String = ""
+
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then
+                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
+            ElseIf (e.State And DrawItemState.ComboBoxEdit) <> 0 Then
+                TextBoxX.DrawWatermark(e.Graphics, WatermarkText, e.Font, Color.Empty, e.Bounds)
+            End If
+            e.DrawFocusRectangle()
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class CheckBoxX

@@ -94,7 +94,7 @@ Public Class DeviceTests
     <Fact>
     Public Sub ConnectionSettingIsKeptAndUsed()
         Run(Sub(forms) forms.frm_attendanceNew.Show())
-        Dim saved = AttendanceRFIDSMS.Module1.con.Replace("DATABASE= attendancedb", "DATABASE=attendancedb")
+        Dim saved = TestConnection.Replace("DATABASE=", "Database=")
         Dim dialog = Task.Run(Sub() Run(Sub(forms) PressKey(forms.frm_attendanceNew, Keys.Alt Or Keys.F5)))
         Wait(1000)
         Run(Sub(forms)

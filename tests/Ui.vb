@@ -5,9 +5,11 @@ Imports AttendanceRFIDSMS.My
 
 ''' <summary>
 ''' Runs the program's forms on one STA thread with a message loop, answers its message boxes and
-''' keeps their text, and resets attendancedb from the schema the program ships.
+''' keeps their text, and resets a database of the tests' own, attendancedb_test, from the schema the
+''' program ships, so that the program's attendancedb is left as it was.
 ''' </summary>
 Friend Module Ui
+    Public Const TestConnection As String = "SERVER=localhost;USER ID=root;PASSWORD=;DATABASE=attendancedb_test;Convert Zero Datetime=True"
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The answer given to the next message boxes; Nothing answers OK or Yes.</summary>
     Public Answer As DialogResult? = Nothing
@@ -85,7 +87,7 @@ Friend Module Ui
         End SyncLock
     End Function
 
-    ''' <summary>Closes every form and loads the shipped schema with its seed user into an emptied attendancedb.</summary>
+    ''' <summary>Closes every form, loads the shipped schema with its seed user into an emptied attendancedb_test and points the program at it.</summary>
     Public Sub ResetProgram()
         Run(Sub(forms)
                 For Each open In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
@@ -104,8 +106,9 @@ Friend Module Ui
         Using connection As New MySqlConnection("SERVER=localhost;USER ID=root;PASSWORD=;Convert Zero Datetime=True")
             connection.Open()
             Dim schema = IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "attendancedb.sql"))
-            Call New MySqlScript(connection, "DROP DATABASE IF EXISTS attendancedb;" & schema).Execute()
+            Call New MySqlScript(connection, "DROP DATABASE IF EXISTS attendancedb_test;" & schema.Replace("attendancedb", "attendancedb_test")).Execute()
         End Using
+        AttendanceRFIDSMS.Module1.con = TestConnection
         Answer = Nothing
         TakeMessages()
     End Sub
@@ -157,7 +160,7 @@ Friend Module Ui
 
     Public Function Query(sql As String) As DataTable
         Dim table As New DataTable
-        Using adapter As New MySqlDataAdapter(sql, "SERVER=localhost;USER ID=root;PASSWORD=;DATABASE=attendancedb;Convert Zero Datetime=True")
+        Using adapter As New MySqlDataAdapter(sql, TestConnection)
             adapter.Fill(table)
         End Using
         Return table
