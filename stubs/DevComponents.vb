@@ -1,7 +1,8 @@
 ' Stand-in for the DevComponents DotNetBar control library, which no package registry serves.
 ' Plain WinForms controls with the members this program's forms use: text boxes, combos, check box
 ' and date input hold and show their values, an empty text box or combo shows its watermark, combos
-' draw their items, SuperTabControl switches its tabs and AnalogClockControl draws its Value. Style-only members are plain properties. No licensing of any kind.
+' draw their items, SuperTabControl switches its tabs and AnalogClockControl draws its Value.
+' Style-only members are plain properties. No licensing of any kind.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports DevComponents.DotNetBar
@@ -297,19 +298,8 @@ Namespace Global.DevComponents.DotNetBar.Controls
             End If
         End Sub
 
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
+        Private Sub RepaintWatermark(sender As Object, e As EventArgs) Handles Me.TextChanged, Me.GotFocus, Me.LostFocus
             Invalidate()
-            MyBase.OnTextChanged(e)
-        End Sub
-
-        Protected Overrides Sub OnGotFocus(e As EventArgs)
-            Invalidate()
-            MyBase.OnGotFocus(e)
-        End Sub
-
-        Protected Overrides Sub OnLostFocus(e As EventArgs)
-            Invalidate()
-            MyBase.OnLostFocus(e)
         End Sub
 
         Friend Shared Sub DrawWatermark(g As Graphics, text As String, font As Font, colour As Color, bounds As Rectangle)
