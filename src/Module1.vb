@@ -105,7 +105,7 @@ Module Module1
     End Sub
     Function computeAge(ByVal dt As Date) As Integer
         computeAge = Today.Year - dt.Year
-        If dt.AddDays(-1) > Today.AddYears(-computeAge) Then computeAge -= 1
+        If dt > Today.AddYears(-computeAge) Then computeAge -= 1
     End Function
     Function saveimage(ByVal pict As PictureBox)
 
@@ -119,6 +119,7 @@ Module Module1
 
         Dim MemStream As New MemoryStream()
         MyNewBitmap.Save(MemStream, System.Drawing.Imaging.ImageFormat.Jpeg)
+        MyNewBitmap.Dispose()
         Dim arrImage As Byte() = MemStream.GetBuffer()
         MemStream.Close()
         Return arrImage

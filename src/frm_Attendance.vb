@@ -256,11 +256,9 @@ Public Class frm_Attendance
                     ' minutes and 00 hours.
                     txtminsTAR.Text = myDiffTarLate.Minutes.ToString + 31
                     If Val(txtminsTAR.Text) >= 60 Then
-                        ' Format rounds the quotient rather than truncating it. Example: 75
-                        ' minutes gives 1.25, shown as "01", which leaves 15 minutes. A negative
-                        ' remainder can arise when rounding takes the hour up, and the sign flip
-                        ' below covers that case.
-                        txthrsTAR.Text = Format((Val(txtminsTAR.Text) / 60), "00")
+                        ' Whole hours by integer division. Example: 90 minutes gives "01", which
+                        ' leaves 30 minutes.
+                        txthrsTAR.Text = Format((Val(txtminsTAR.Text) \ 60), "00")
                         txtminsTAR.Text = Format((Val(txtminsTAR.Text) - (Val(txthrsTAR.Text) * 60)), "00")
                         txthrsTAR.Text = Format((Val(txthrsTARHRS.Text) + Val(txthrsTAR.Text)), "00")
                     Else
@@ -342,10 +340,10 @@ Public Class frm_Attendance
                 txtmins.Text = 0
             End If
 
-            'if true .populate undertime values on work
-            If Val(txthrsUT.Text) > 0 Then
-                txthrs.Text = Val(txthrs.Text) - Val(txthrsUT.Text)
-                txtmins.Text = 60 - Val(txtminsUT.Text)
+            'if true .populate undertime values on work: undertime minutes borrow an hour
+            If Val(txthrsUT.Text) > 0 Or Val(txtminsUT.Text) > 0 Then
+                txthrs.Text = Val(txthrs.Text) - Val(txthrsUT.Text) - Math.Sign(Val(txtminsUT.Text))
+                txtmins.Text = (60 - Val(txtminsUT.Text)) Mod 60
             End If
 
             'if lahat ng values ay 0 or negative numbers. ilagay ug '0',iwas hassle na sa calculation
@@ -404,7 +402,8 @@ Public Class frm_Attendance
     Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked Then
             Call clrHRSMINS()
-            Call compute_work(1)
+            ' No attendance_time row has id 0, so the figures only fill the text boxes.
+            Call compute_work(0)
 
         Else
             Call clrHRSMINS()
@@ -479,7 +478,7 @@ Public Class frm_Attendance
             SerialPort.Write("1-")
         Else
             ConnectSerial()
-            SerialPort.Write("1-")
+            If SerialPort.IsOpen Then SerialPort.Write("1-") Else MsgBox("Port not available")
         End If
     End Sub
 
@@ -525,6 +524,8 @@ Public Class frm_Attendance
             MyMailMessage.IsBodyHtml = False
             MyMailMessage.Body = xmsg
             SMTP.Send(MyMailMessage)
+            MyMailMessage.Dispose()
+            SMTP.Dispose()
 
         Catch smtpEx As Exception
             Timer2.Stop()
@@ -548,11 +549,14 @@ Public Class frm_Attendance
         Try
             'put here ang START and END DATE para nya sa attendance_time.
             ds = Execute( _
-                "SELECT  * FROM  attendance_time WHERE time_in_work<>'' AND  time_out_work<>'' AND   id BETWEEN 3758 AND 1000  ")
+                "SELECT  * FROM  attendance_time WHERE time_in_work<>'' AND  time_out_work<>'' AND   id BETWEEN 1000 AND 3758  ")
             For i As Integer = 0 To (ds.Tables(0).Rows.Count - 1)
                 employee_ids = ds.Tables(0).Rows(i)("employee_id")
                 attendance_id = ds.Tables(0).Rows(i)("id")
                 date_time = Format(ds.Tables(0).Rows(i)("attendance_date"), "yyyy-MM-dd")
+                ' Without a log the row keeps its own time.
+                dateTimeIn = Format(ds.Tables(0).Rows(i)("time_in_work"), "yyyy-MM-dd HH:mm:ss")
+                dateTimeOut = Format(ds.Tables(0).Rows(i)("time_out_work"), "yyyy-MM-dd HH:mm:ss")
                 ' Takes one IN record for that date and the OUT record with the highest id.
                 ds1 = Execute("SELECT  * FROM  employee_attendance WHERE employee_id ='" & employee_ids & "' AND action='IN' AND date_time LIKE '%" & date_time & "%' LIMIT 1")
                 If ds1.Tables(0).Rows.Count <> 0 Then

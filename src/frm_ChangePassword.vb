@@ -23,6 +23,7 @@ Public Class frm_ChangePassword
         If txtOPassword.Text = password Then
             If txtNPassword.Text = txtRPassword.Text Then
                 Execute("UPDATE users SET password='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(txtNPassword.Text) & "' WHERE id='" & userId & "'", Nothing, Nothing)
+                password = txtNPassword.Text
                 MsgBox("Password successfully changed.", MsgBoxStyle.Information, "Password")
                 Me.Close()
             Else

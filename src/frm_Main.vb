@@ -104,8 +104,8 @@ Public Class frm_Main
             back = New MySql.Data.MySqlClient.MySqlBackup(cmd)
             back.ImportFromFile(IO.Path.GetFullPath(OPF.FileName))
             MsgBox("Import Database Success", MsgBoxStyle.Information, "Successfull")
-            conn.Close()
         End If
+        conn.Close()
 
     End Sub
 

@@ -11,9 +11,10 @@ Public Class  frm_RFID
     End Sub
 
     Sub loadDGV()
-        ' Fields are joined without separators, so a term can match across two fields. An empty
-        ' search becomes "%%" and lists every row, newest id first.
-        SQL = "SELECT r.id,fname,lname, r.status,id_no,rfid,expiration_date FROM login_verification r INNER JOIN registrations reg ON reg.id=r.registration_id  WHERE CONCAT(fname,lname,id_no,expiration_date,r.status) LIKE @txt ORDER BY r.id DESC"
+        ' Fields are joined without separators, so a term can match across two fields; CONCAT_WS
+        ' skips a NULL expiration date. An empty search becomes "%%" and lists every row, newest id
+        ' first.
+        SQL = "SELECT r.id,fname,lname, r.status,id_no,rfid,expiration_date FROM login_verification r INNER JOIN registrations reg ON reg.id=r.registration_id  WHERE CONCAT_WS('',fname,lname,id_no,expiration_date,r.status) LIKE @txt ORDER BY r.id DESC"
         Using ds As New DataSet
             Using dts = New MySqlDataAdapter(SQL, con)
                 DataParameter(dts, "@txt", "%" & txtSearch.Text & "%")
@@ -46,6 +47,10 @@ Public Class  frm_RFID
                 btnEdit.Enabled = True
                 btnRefresh.Enabled = True
             End If
+        Catch ex As MySqlException
+            ' The fields still hold the previous card, so they can't be saved to this one.
+            btnEdit.Enabled = False
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -64,7 +69,7 @@ Public Class  frm_RFID
             cboStatus.Text = ds.Tables(0)(0).Item("status")
             lblID.Text = ds.Tables(0)(0).Item("id_no")
             txtRFID.Text = ds.Tables(0)(0).Item("rfid")
-            dtpExpiration.Text = ds.Tables(0)(0).Item("expiration_date")
+            dtpExpiration.Text = ds.Tables(0)(0).Item("expiration_date").ToString
             viewimage(ds.Tables(0)(0).Item("pic"), PictureBox1)
         End If
     End Sub

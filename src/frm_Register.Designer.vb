@@ -382,7 +382,7 @@ Partial Class frm_Register
         '
         'ComboItem6
         '
-        Me.ComboItem6.Text = "ComboItem6"
+        Me.ComboItem6.Text = "Teacher"
         '
         'txtSection
         '

@@ -86,6 +86,10 @@ Public Class frm_Register
             btnAdd.Enabled = False
             btnEdit.Text = "&Edit"
             txtef()
+        Catch ex As MySqlException
+            ' The fields still hold the previous record, so they can't be saved to this one.
+            btnEdit.Enabled = False
+            MsgBox(ex.Message)
         Catch ex As Exception
         End Try
     End Sub
@@ -105,7 +109,7 @@ Public Class frm_Register
             cboStatus.Text = ds.Tables(0)(0)("status")
             txtIDNo.Text = ds.Tables(0)(0)("id_no")
             cboGender.Text = ds.Tables(0)(0)("gender")
-            dtpBdate.Text = ds.Tables(0)(0)("birthdate")
+            dtpBdate.Text = ds.Tables(0)(0)("birthdate").ToString
             txtParentNo.Text = ds.Tables(0)(0)("parent_number")
             txtSection.Text = ds.Tables(0)(0)("section")
             txtMname.Text = ds.Tables(0)(0)("mname")
@@ -212,8 +216,9 @@ Public Class frm_Register
             ' gif.
             Dim data As String = Microsoft.VisualBasic.Right(OFD.FileName, 4).Replace(".", "").ToUpper()
             If data = "JPEG" Or data = "JPG" Or data = "PNG" Or data = "BMP" Or data = "GIF" Then
-                ' Image.FromFile keeps the file locked while the image is in use.
-                PictureBox1.Image = System.Drawing.Image.FromFile(OFD.FileName)
+                ' Read through memory, so the file is not kept locked; the replaced image is released.
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+                PictureBox1.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OFD.FileName)))
             Else
                 MessageBox.Show("Invalid type of image.", "System", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If

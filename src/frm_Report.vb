@@ -42,9 +42,9 @@ Public Class frm_Report
             Using ds As New DataSet
                 Using da As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, con)
                     Dim d1 As Date = DateTimePicker1.Text
-                    ' Picker text carries only a date, so if date_time holds times, rows after
-                    ' midnight of the end date fall outside BETWEEN.
-                    Dim d2 As Date = DateTimePicker2.Text
+                    ' Picker text carries only a date, so the end bound is the last second of
+                    ' that day, and every row of the end date falls inside BETWEEN.
+                    Dim d2 As Date = CDate(DateTimePicker2.Text).AddDays(1).AddSeconds(-1)
                     DataParameter(da, "@txt", "%" & txtSearch.Text & "%")
                     DataParameter(da, "@dtfrom", d1)
                     DataParameter(da, "@dtTo", d2)

@@ -9,11 +9,11 @@ Public Class frm_SendSMS
         For i As Integer = 0 To AvailablePorts.Length - 2
             cboSMSCon.Items.Add(AvailablePorts(i))
         Next
-        ' With no modem listed the list is empty and setting index 0 throws.
-        cboSMSCon.SelectedIndex = 0
+        ' With no modem listed the port stays closed, and sendSMS says "Port not available".
+        If cboSMSCon.Items.Count <> 0 Then cboSMSCon.SelectedIndex = 0
         ' The port name is the first five characters, trimmed: "COM3 - A" gives "COM3".
         lblSMSPort.Text = Trim(Mid(cboSMSCon.Text, 1, 5))
-        serialSMS(lblSMSPort.Text)
+        If lblSMSPort.Text <> "" Then serialSMS(lblSMSPort.Text)
         ds = Execute("SELECT id,CONCAT(lname,', ',fname)name FROM registrations ORDER BY lname", Nothing, Nothing)
 
 
@@ -79,10 +79,11 @@ Public Class frm_SendSMS
     Private Sub btnSend_Click(sender As System.Object, e As System.EventArgs) Handles btnSend.Click
         If chkManual.Checked = True Then
             sendSMS(txtMsg.Text, txtContact.Text)
-        ElseIf chkManual.Checked = True Then
-            ds = Execute("SELECT * FROM registrations WHERE id='" & Replace(CStr(cboName.SelectedItem), "'", "''") & "'", Nothing, Nothing)
+        ElseIf chkSelected.Checked = True Then
+            ds = Execute("SELECT * FROM registrations WHERE id='" & Replace(CStr(cboName.SelectedValue), "'", "''") & "'", Nothing, Nothing)
             If ds.Tables(0).Rows.Count <> 0 Then
                 txtContact.Text = ds.Tables(0).Rows(0).Item("parent_number")
+                sendSMS(txtMsg.Text, txtContact.Text)
             End If
         ElseIf chkAll.Checked = True Then
             ds = Execute("SELECT parent_number FROM registrations", Nothing, Nothing)
@@ -93,7 +94,7 @@ Public Class frm_SendSMS
                 sendSMS(txtMsg.Text, txtContact.Text)
             Next
         End If
-        MsgBox("Message successfully send")
+        If SerialPort1.IsOpen And (chkManual.Checked Or chkSelected.Checked Or chkAll.Checked) Then MsgBox("Message successfully send")
     End Sub
 
 

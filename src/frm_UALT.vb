@@ -7,9 +7,9 @@ Public Class frm_UALT
         filldgv()
     End Sub
     Sub filldgv()
-        ' Names are joined without a space for matching, and a NULL in any joined column makes
-        ' CONCAT NULL, hiding that row.
-        SQL = "SELECT ul.id,role,CONCAT(fname,' ',lname) as fullname , ul.action, ul.dt  FROM ualt ul INNER JOIN users s ON ul.userID=s.id  WHERE CONCAT(fname,lname,role,dt,action) LIKE @txt  ORDER by ul.ID DESC"
+        ' Names are joined with a space for matching, as the grid shows them, and CONCAT_WS skips a
+        ' NULL column instead of hiding the row.
+        SQL = "SELECT ul.id,role,CONCAT(fname,' ',lname) as fullname , ul.action, ul.dt  FROM ualt ul INNER JOIN users s ON ul.userID=s.id  WHERE CONCAT_WS('',fname,' ',lname,role,dt,action) LIKE @txt  ORDER by ul.ID DESC"
         Using msda As New MySqlDataAdapter(SQL, con), ds As New DataSet
             DataParameter(msda, "@txt", "%" & txtSearch.Text & "%")
             msda.Fill(ds)

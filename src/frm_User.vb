@@ -86,6 +86,10 @@ Public Class frm_User
                 btnEdit.Text = "&Edit"
                 txtef()
             End If
+        Catch ex As MySqlException
+            ' The fields still hold the previous user, so they can't be saved to this one.
+            btnEdit.Enabled = False
+            MsgBox(ex.Message)
         Catch ex As Exception
 
         End Try
@@ -185,7 +189,10 @@ Public Class frm_User
             editt()
             Insert0Update1 = 1
         ElseIf btnEdit.Text = "&Update" Then
-
+            If Execute("SELECT * FROM users WHERE username=@username AND id<>@id", "@username,@id", {txtUsername.Text, userId}).Tables(0).Rows.Count <> 0 Then
+                MsgBox("Information already existed.", vbExclamation, "Existed")
+                Exit Sub
+            End If
             InserOrUpdate()
         End If
     End Sub
@@ -216,7 +223,9 @@ Public Class frm_User
         If OFD.ShowDialog() = DialogResult.OK Then
             Dim extension = Microsoft.VisualBasic.Right(OFD.FileName, 4).Replace(".", "").ToUpper()
             If extension = "JPEG" Or extension = "JPG" Or extension = "PNG" Or extension = "BMP" Or extension = "GIF" Then
-                PictureBox1.Image = Image.FromFile(OFD.FileName)
+                ' Read through memory, so the file is not kept locked; the replaced image is released.
+                If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
+                PictureBox1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OFD.FileName)))
             Else
                 MessageBox.Show("Invalid type of image.", "System", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If

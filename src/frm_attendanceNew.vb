@@ -141,18 +141,21 @@ Public Class frm_attendanceNew
             If ds.Tables(0).Rows.Count <> 0 Then
 
                 ' These checks run before the SMS and the insert, so a rejected card is never
-                ' logged or texted. Their early exits also leave txtRFID uncleared.
+                ' logged or texted. Their early exits clear txtRFID, so the next tag starts afresh.
                 If ds.Tables(0).Rows(0)("estat") = "Inactive" Then
                     MessageBox.Show("Account is inactive")
+                    txtRFID.Clear() : Timer2.Stop()
                     Exit Sub
                 End If
                 If ds.Tables(0).Rows(0)("rstat") = "Inactive" Then
                     MessageBox.Show("RFID Account is inactive")
+                    txtRFID.Clear() : Timer2.Stop()
                     Exit Sub
                 End If
                 ' An expiration time equal to now counts as expired.
                 If ds.Tables(0).Rows(0)("expiration_date") <= Date.Now Then
                     MessageBox.Show("RFID Account is expired")
+                    txtRFID.Clear() : Timer2.Stop()
                     Exit Sub
                 End If
 
@@ -224,7 +227,7 @@ Public Class frm_attendanceNew
             SerialPort.Write(("1-"))
         Else
             ConnectSerial()
-            SerialPort.Write(("1-"))
+            If SerialPort.IsOpen Then SerialPort.Write(("1-")) Else MsgBox("Port not available")
         End If
     End Sub
     Private Sub btnConnectRFID_Click(sender As Object, e As EventArgs) Handles btnConnectRFID.Click
@@ -246,9 +249,10 @@ Public Class frm_attendanceNew
         For i As Integer = 0 To AvailablePorts.Length - 2
             cboSMSCon.Items.Add(AvailablePorts(i))
         Next
-        cboSMSCon.SelectedIndex = 0
+        ' With no modem listed the port stays closed, and sendSMS says "Port not available".
+        If cboSMSCon.Items.Count <> 0 Then cboSMSCon.SelectedIndex = 0
         lblSMSPort.Text = Trim(Mid(cboSMSCon.Text, 1, 5))
-        serialSMS(lblSMSPort.Text)
+        If lblSMSPort.Text <> "" Then serialSMS(lblSMSPort.Text)
     End Sub
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         lblmonth.Text = DateTime.Now.ToString("MMMM")

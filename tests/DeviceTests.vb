@@ -29,6 +29,21 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub SmsTabOpensWithoutAModem()
+        LogIn("admin", "admin")
+        IO.Directory.SetCurrentDirectory(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "no-modem")).FullName)
+        Try
+            Run(Sub(forms)
+                    forms.frm_Main.SuperTabControl1.SelectedTabIndex = 6
+                    forms.frm_SendSMS.btnSend.PerformClick()
+                End Sub)
+        Finally
+            IO.Directory.SetCurrentDirectory(Environment.GetEnvironmentVariable("PWD"))
+        End Try
+        Assert.Contains("Port not available", TakeMessages())
+    End Sub
+
+    <Fact>
     Public Sub ReaderTapRecordsAttendanceAndTextsTheParent()
         Dim photo As New IO.MemoryStream()
         Call New Bitmap(8, 8).Save(photo, Imaging.ImageFormat.Jpeg)
@@ -52,14 +67,17 @@ Public Class DeviceTests
 
     <Fact>
     Public Sub RefusedCardsRecordNothing()
-        Run(Sub(forms) forms.frm_attendanceNew.Show())
-        Dim answers As New List(Of String)
+        Run(Sub(forms)
+                forms.frm_attendanceNew.Show()
+                forms.frm_attendanceNew.btnConnectRFID.PerformClick()
+            End Sub)
+        Dim answers = TakeMessages()
         For Each card In {"IN,0002222", "IN,0003333", "IN,0004444", "OUT,0009999"}
             Run(Sub(forms) forms.frm_attendanceNew.txtRFID.Text = card)
             Wait(1500)
             answers.AddRange(TakeMessages())
         Next
-        Assert.Equal({"Account is inactive", "RFID Account is inactive", "RFID Account is expired"}, answers)
+        Assert.Equal({"Port not available", "Account is inactive", "RFID Account is inactive", "RFID Account is expired"}, answers)
         Assert.Equal("ID|NAME|NO INFO", Run(Function(forms) String.Join("|", forms.frm_attendanceNew.lblNo.Text, forms.frm_attendanceNew.lblname.Text, forms.frm_attendanceNew.lblRemarks.Text)))
         Assert.Equal(0, Query("SELECT * FROM attendance").Rows.Count)
     End Sub

@@ -48,8 +48,23 @@ Public Class EmployeeKioskTests
 
     <Fact>
     Public Sub UnknownCardDisablesBothButtons()
+        Run(Sub(forms)
+                forms.frm_Attendance.cboRFIDCon.Text = "COM21"
+                forms.frm_Attendance.btnConnectRFID.PerformClick()
+            End Sub)
+        Assert.Equal({"Port not available"}, TakeMessages())
         Assert.Equal("ID|NAME|False|False", Scan("0009999"))
         Assert.Equal("NO INFO", Run(Function(forms) forms.frm_Attendance.lblRemarks.Text))
+    End Sub
+
+    <Fact>
+    Public Sub WorkTotalCountsTardinessAndUndertime()
+        Query("INSERT INTO attendance_time (id,employee_id,attendance_date,time_in_work,time_out_work) VALUES " &
+              "(3001,1,CURDATE(),CONCAT(CURDATE(),' 10:00:00'),CONCAT(CURDATE(),' 18:00:00')),(3002,1,CURDATE(),CONCAT(CURDATE(),' 08:30:00'),CONCAT(CURDATE(),' 16:30:00'))," &
+              "(3003,1,CURDATE(),CONCAT(CURDATE(),' 08:30:00'),CONCAT(CURDATE(),' 17:00:00')),(3004,1,CURDATE(),CONCAT(CURDATE(),' 08:30:00'),CONCAT(CURDATE(),' 17:30:00'))")
+        Run(Sub(forms) forms.frm_Attendance.Button2.PerformClick())
+        Assert.Equal({"Done"}, TakeMessages())
+        Assert.Equal("07:00:00 06:30:00 07:00:00 07:30:00", String.Join(" ", Query("SELECT total_work FROM attendance_time ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString())))
     End Sub
 
     <Fact>

@@ -48,7 +48,9 @@ Public Class MainTests
         Assert.Equal({"Retype Password."}, TakeMessages())
         changePassword("admin", "secret", "secret")
         Assert.Equal({"Password successfully changed."}, TakeMessages())
-        Assert.Equal("admin=secret ben=benpw", String.Join(" ", Query("SELECT CONCAT(username,'=',password) FROM users ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
+        changePassword("secret", "third", "third")
+        Assert.Equal({"Password successfully changed."}, TakeMessages())
+        Assert.Equal("admin=third ben=benpw", String.Join(" ", Query("SELECT CONCAT(username,'=',password) FROM users ORDER BY id").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
     End Sub
 
     <Fact>

@@ -90,20 +90,33 @@ Public Class StaffTests
                 Assert.Equal("2011-03-05", f.dtpBdate.Text)
                 PrivateControl(f, "btnEdit").PerformClick()
                 f.txtRoom.Text = "C"
+                f.cboRole.SelectedIndex = 1
                 PrivateControl(f, "btnEdit").PerformClick()
                 f.txtSearch.Text = "Luis"
                 f.DGViewUser.ClearSelection()
                 f.DGViewUser.Rows(0).Selected = True
                 PrivateControl(f, "btnAcDeative").PerformClick()
             End Sub)
-        Assert.Equal("C Deactive", String.Join(" ", Query("SELECT room,status FROM registrations WHERE fname='Luis'").Rows(0).ItemArray))
+        Assert.Equal("C Teacher Deactive", String.Join(" ", Query("SELECT room,role,status FROM registrations WHERE fname='Luis'").Rows(0).ItemArray))
     End Sub
 
     <Fact>
     Public Sub RfidCardsAreListedAndUpdated()
-        Query("INSERT INTO login_verification (registration_id,rfid,expiration_date,status) VALUES (1,'0001234','2030-01-01','Active')")
+        Query("INSERT INTO registrations (id_no,fname,lname) VALUES ('S-3','Luis','Santos')")
+        Query("INSERT INTO login_verification (registration_id,rfid,expiration_date,status) VALUES (1,'0001234','2030-01-01','Active'),(2,'0005555',NULL,'Active')")
         Run(Sub(forms)
                 Dim f = forms.frm_RFID
+                f.txtSearch.Text = "S-"
+                f.DGView.ClearSelection()
+                f.DGView.Rows(1).Selected = True
+                f.DGView.ClearSelection()
+                f.DGView.Rows(0).Selected = True
+                Assert.Equal("Santos, Luis|S-3|0005555||True", String.Join("|", f.lblName.Text, f.lblID.Text, f.txtRFID.Text, f.dtpExpiration.Text, PrivateControl(f, "btnEdit").Enabled))
+                AttendanceRFIDSMS.Module1.con = TestConnection.Replace("attendancedb_test", "attendancedb_missing")
+                f.DGView.ClearSelection()
+                f.DGView.Rows(1).Selected = True
+                AttendanceRFIDSMS.Module1.con = TestConnection
+                Assert.False(PrivateControl(f, "btnEdit").Enabled)
                 f.txtSearch.Text = "S-1"
                 f.DGView.ClearSelection()
                 f.DGView.Rows(0).Selected = True
@@ -113,8 +126,10 @@ Public Class StaffTests
                 f.txtRFID.Text = "0009999"
                 PrivateControl(f, "btnEdit").PerformClick()
             End Sub)
-        Assert.Equal({"Information successfully updated."}, TakeMessages())
-        Assert.Equal("Inactive 2031-06-30 0009999", String.Join(" ", Query("SELECT status,DATE_FORMAT(expiration_date,'%Y-%m-%d'),rfid FROM login_verification").Rows(0).ItemArray))
+        Dim messages = TakeMessages()
+        Assert.Contains("Unknown database 'attendancedb_missing'", messages(0))
+        Assert.Equal("Information successfully updated.", messages.Single(Function(m) Not m.Contains("attendancedb_missing")))
+        Assert.Equal("Inactive 2031-06-30 0009999", String.Join(" ", Query("SELECT status,DATE_FORMAT(expiration_date,'%Y-%m-%d'),rfid FROM login_verification WHERE id=1").Rows(0).ItemArray))
     End Sub
 
     <Fact>
@@ -126,7 +141,7 @@ Public Class StaffTests
                             f.txtSearch.Text = ""
                             Dim listed = f.DGView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
                             f.DateTimePicker1.Value = New Date(2026, 1, 1)
-                            f.DateTimePicker2.Value = New Date(2026, 1, 31)
+                            f.DateTimePicker2.Value = New Date(2026, 1, 6)
                             PrivateControl(f, "btnEdit").PerformClick()
                             Return listed.ToString()
                         End Function)
