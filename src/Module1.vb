@@ -110,6 +110,8 @@ Module Module1
     Function saveimage(ByVal pict As PictureBox)
 
         Dim mybitmap As Bitmap = pict.Image
+        ' A record loaded with no photo keeps none.
+        If mybitmap Is Nothing Then Return Nothing
         ' Every saved photo is redrawn at 200 by 200 pixels and stored as JPEG, whatever its
         ' source size or shape.
         Dim MyNewBitmap As New Bitmap(200, 200)

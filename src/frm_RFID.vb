@@ -79,7 +79,8 @@ Public Class  frm_RFID
         Using ds As New DataSet
             Using dts = New MySqlDataAdapter(SQL, con)
                 DataParameter(dts, "@status", cboStatus.Text)
-                DataParameter(dts, "@expiration_date", dtpExpiration.Text)
+                ' A card loaded with no expiration date keeps none.
+                DataParameter(dts, "@expiration_date", If(dtpExpiration.Text = "", DBNull.Value, CObj(dtpExpiration.Text)))
                 DataParameter(dts, "@rfid", txtRFID.Text)
                 DataParameter(dts, "@id", rfid_id)
                 ' Fill only executes the UPDATE here. It returns no rows, so ds stays empty.

@@ -143,8 +143,8 @@ Public Class frm_Register
                 DataParameter(sda, "@id_no", txtIDNo.Text)
                 DataParameter(sda, "@gender", cboGender.Text)
                 ' The picker's custom format makes this a "yyyy-MM-dd" string, for example
-                ' "2010-03-05".
-                DataParameter(sda, "@birthdate", dtpBdate.Text)
+                ' "2010-03-05". A record loaded with no birthdate keeps none.
+                DataParameter(sda, "@birthdate", If(dtpBdate.Text = "", DBNull.Value, CObj(dtpBdate.Text)))
                 DataParameter(sda, "@parent_number", txtParentNo.Text)
                 DataParameter(sda, "@section", txtSection.Text)
                 DataParameter(sda, "@mname", txtMname.Text)

@@ -34,6 +34,7 @@ Public Class StaffTests
         Assert.Equal("Ben Reyes User Active ben pw", String.Join(" ", ben.ItemArray.Take(6)))
         Assert.Equal({&HFF, &HD8}, CType(ben("pic"), Byte()).Take(2).Select(Function(b) CInt(b)))
         Assert.Equal(2, Query("SELECT * FROM users").Rows.Count)
+        Query("UPDATE users SET pic=NULL WHERE username='ben'")
 
         Run(Sub(forms)
                 Dim f = forms.frm_User
@@ -50,7 +51,7 @@ Public Class StaffTests
                 PrivateControl(f, "btnAcDeative").PerformClick()
             End Sub)
         Assert.Equal({"Information successfully updated.", "Are you sure ?", "Information successfully updated."}, TakeMessages())
-        Assert.Equal("Benjamin Deactive", String.Join(" ", Query("SELECT fname,status FROM users WHERE username='ben'").Rows(0).ItemArray))
+        Assert.Equal("Benjamin Deactive 1", String.Join(" ", Query("SELECT fname,status,pic IS NULL FROM users WHERE username='ben'").Rows(0).ItemArray))
     End Sub
 
     <Fact>
@@ -112,6 +113,8 @@ Public Class StaffTests
                 f.DGView.ClearSelection()
                 f.DGView.Rows(0).Selected = True
                 Assert.Equal("Santos, Luis|S-3|0005555||True", String.Join("|", f.lblName.Text, f.lblID.Text, f.txtRFID.Text, f.dtpExpiration.Text, PrivateControl(f, "btnEdit").Enabled))
+                f.cboStatus.Text = "Inactive"
+                PrivateControl(f, "btnEdit").PerformClick()
                 AttendanceRFIDSMS.Module1.con = TestConnection.Replace("attendancedb_test", "attendancedb_missing")
                 f.DGView.ClearSelection()
                 f.DGView.Rows(1).Selected = True
@@ -127,8 +130,9 @@ Public Class StaffTests
                 PrivateControl(f, "btnEdit").PerformClick()
             End Sub)
         Dim messages = TakeMessages()
-        Assert.Contains("Unknown database 'attendancedb_missing'", messages(0))
-        Assert.Equal("Information successfully updated.", messages.Single(Function(m) Not m.Contains("attendancedb_missing")))
+        Assert.Contains(messages, Function(m) m.Contains("Unknown database 'attendancedb_missing'"))
+        Assert.Equal({"Information successfully updated.", "Information successfully updated."}, messages.Where(Function(m) Not m.Contains("attendancedb_missing")))
+        Assert.Equal("Inactive|", String.Join("|", Query("SELECT status,IFNULL(expiration_date,'') FROM login_verification WHERE id=2").Rows(0).ItemArray))
         Assert.Equal("Inactive 2031-06-30 0009999", String.Join(" ", Query("SELECT status,DATE_FORMAT(expiration_date,'%Y-%m-%d'),rfid FROM login_verification WHERE id=1").Rows(0).ItemArray))
     End Sub
 
