@@ -7,7 +7,7 @@ Public Class frm_ChangePassword
 
     End Sub
 
-    Private Sub CheckBoxX3_CheckedChanged(sender As Object, e As EventArgs) Handles chkiShowPassword.CheckedChanged
+    Private Sub chkiShowPassword_CheckedChanged(sender As Object, e As EventArgs) Handles chkiShowPassword.CheckedChanged
         If chkiShowPassword.Checked = True Then
             txtOPassword.PasswordChar = ""
             txtNPassword.PasswordChar = ""

@@ -24,7 +24,7 @@ Public Class  frm_RFID
         End Using
     End Sub
 
-    Private Sub DGViewChapter_Click(sender As Object, e As EventArgs) Handles DGView.Click
+    Private Sub DGView_Click(sender As Object, e As EventArgs) Handles DGView.Click
         dgvClick()
     End Sub
 
@@ -32,7 +32,7 @@ Public Class  frm_RFID
     ''' Rebinding the grid in loadDGV also raises this, so each search keystroke reloads the
     ''' selected person's details.
     ''' </summary>
-    Private Sub DGViewChapter_SelectionChanged(sender As Object, e As EventArgs) Handles DGView.SelectionChanged
+    Private Sub DGView_SelectionChanged(sender As Object, e As EventArgs) Handles DGView.SelectionChanged
         dgvClick()
     End Sub
 

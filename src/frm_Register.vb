@@ -8,7 +8,7 @@ Public Class frm_Register
         End Select
     End Sub
 
-    Private Sub frm_User_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_Register_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         GridViewSettings(DGViewUser)
         DGViewUser.Columns("status").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
         resetall()
@@ -66,11 +66,11 @@ Public Class frm_Register
             End Using
         End Using
     End Sub
-    Private Sub DGViewChapter_Click(sender As Object, e As EventArgs) Handles DGViewUser.Click
+    Private Sub DGViewUser_Click(sender As Object, e As EventArgs) Handles DGViewUser.Click
         dgvClick()
     End Sub
 
-    Private Sub DGViewChapter_SelectionChanged(sender As Object, e As EventArgs) Handles DGViewUser.SelectionChanged
+    Private Sub DGViewUser_SelectionChanged(sender As Object, e As EventArgs) Handles DGViewUser.SelectionChanged
         dgvClick()
     End Sub
     Sub dgvClick()

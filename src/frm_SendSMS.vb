@@ -1,7 +1,7 @@
 Imports System.IO.Ports
 Imports System.Management
 Public Class frm_SendSMS
-    Private Sub frm_SendReceive_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_SendSMS_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim AvailablePorts() As String
         AvailablePorts = Split(ModemsConnected, "***")
         ' Each entry ends with "***", so Split leaves an empty last element that the loop skips:

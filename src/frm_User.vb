@@ -66,11 +66,11 @@ Public Class frm_User
     End Sub
 
 
-    Private Sub DGViewChapter_Click(sender As Object, e As EventArgs) Handles DGViewUser.Click
+    Private Sub DGViewUser_Click(sender As Object, e As EventArgs) Handles DGViewUser.Click
         Call dgvClick()
     End Sub
 
-    Private Sub DGViewChapter_SelectionChanged(sender As Object, e As EventArgs) Handles DGViewUser.SelectionChanged
+    Private Sub DGViewUser_SelectionChanged(sender As Object, e As EventArgs) Handles DGViewUser.SelectionChanged
         Call dgvClick()
     End Sub
 

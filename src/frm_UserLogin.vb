@@ -17,7 +17,7 @@ Public Class frm_UserLogin
         End Select
     End Sub
 
-    Private Sub frm_Login_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frm_UserLogin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         KeyPreview = True
         CenterToScreen()
         Timer1.Start()
@@ -80,15 +80,15 @@ Public Class frm_UserLogin
         lbldt.Text = "Date and Time : " & FormatDateTime(Now, DateFormat.LongDate) & "   " & FormatDateTime(TimeOfDay, DateFormat.LongTime)
     End Sub
 
-    Private Sub txtup_TextChanged(sender As Object, e As EventArgs) Handles txtPassword.TextChanged
+    Private Sub txtPassword_TextChanged(sender As Object, e As EventArgs) Handles txtPassword.TextChanged
         btnenable()
     End Sub
 
-    Private Sub txtun_TextChanged(sender As Object, e As EventArgs) Handles txtUsername.TextChanged
+    Private Sub txtUsername_TextChanged(sender As Object, e As EventArgs) Handles txtUsername.TextChanged
         btnenable()
     End Sub
 
-    Private Sub btnC_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         clrinfo()
         txtUsername.Text = ""
         loadagain()

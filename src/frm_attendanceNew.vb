@@ -7,7 +7,7 @@ Public Class frm_attendanceNew
     ''' </summary>
     Dim myD1 As New myMethodDelegate(AddressOf myShowStringMethod)
     Public Delegate Sub myMethodDelegate(text As String)
-    Private Sub frm_Attendance_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frm_attendanceNew_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' Alt+F4 is swallowed so the kiosk can't be closed from the keyboard. This needs
         ' KeyPreview, which is set in Load.
         If e.Alt And e.KeyCode = Keys.F4 Then
