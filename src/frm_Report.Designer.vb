@@ -26,7 +26,7 @@ Partial Class frm_Report
         Me.txtSearch = New System.Windows.Forms.ToolStripTextBox()
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
-        Me.btnEdit = New System.Windows.Forms.ToolStripButton()
+        Me.btnReport = New System.Windows.Forms.ToolStripButton()
         Me.OFD = New System.Windows.Forms.OpenFileDialog()
         Me.DGView = New System.Windows.Forms.DataGridView()
         Me.xid = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -70,7 +70,7 @@ Partial Class frm_Report
         Me.ToolStrip2.BackColor = System.Drawing.Color.White
         Me.ToolStrip2.Font = New System.Drawing.Font("Calibri", 12.0!)
         Me.ToolStrip2.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnEdit, Me.ToolStripSeparator4, Me.txtSearch, Me.ToolStripLabel1})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnReport, Me.ToolStripSeparator4, Me.txtSearch, Me.ToolStripLabel1})
         Me.ToolStrip2.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
@@ -78,12 +78,12 @@ Partial Class frm_Report
         Me.ToolStrip2.TabIndex = 1335
         Me.ToolStrip2.Text = "ToolStrip2"
         '
-        'btnEdit
+        'btnReport
         '
-        Me.btnEdit.Image = My.Resources.Resources.report
-        Me.btnEdit.Name = "btnEdit"
-        Me.btnEdit.Size = New System.Drawing.Size(103, 36)
-        Me.btnEdit.Text = "&Report"
+        Me.btnReport.Image = My.Resources.Resources.report
+        Me.btnReport.Name = "btnReport"
+        Me.btnReport.Size = New System.Drawing.Size(103, 36)
+        Me.btnReport.Text = "&Report"
         '
         'OFD
         '
@@ -203,7 +203,7 @@ Partial Class frm_Report
     Friend WithEvents lname As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents date_time As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents action As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents btnEdit As System.Windows.Forms.ToolStripButton
+    Private WithEvents btnReport As System.Windows.Forms.ToolStripButton
     Friend WithEvents CRV As CrystalDecisions.Windows.Forms.CrystalReportViewer
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker

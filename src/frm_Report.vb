@@ -34,7 +34,7 @@ Public Class frm_Report
         loadDGV()
     End Sub
 
-    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+    Private Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
         Try
             CRV.Visible = True
             SQL = "SELECT r.id,CONCAT(lname,', ',fname)name,id_no,date_time,action FROM attendance r INNER JOIN registrations reg ON reg.id=r.registration_id " & _

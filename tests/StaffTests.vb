@@ -146,7 +146,7 @@ Public Class StaffTests
                             Dim listed = f.DGView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
                             f.DateTimePicker1.Value = New Date(2026, 1, 1)
                             f.DateTimePicker2.Value = New Date(2026, 1, 6)
-                            PrivateControl(f, "btnEdit").PerformClick()
+                            PrivateControl(f, "btnReport").PerformClick()
                             Return listed.ToString()
                         End Function)
         Assert.Empty(TakeMessages())
