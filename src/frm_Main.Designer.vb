@@ -49,7 +49,7 @@ Partial Class frm_Main
         Me.SuperTabControl1 = New DevComponents.DotNetBar.SuperTabControl()
         Me.SuperTabControlPanel3 = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.SuperTabItem4 = New DevComponents.DotNetBar.SuperTabItem()
-        Me.UserPnl = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.aboutPnl = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.SuperTabItem1 = New DevComponents.DotNetBar.SuperTabItem()
         Me.SuperTabControlPanel5 = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.SuperTabItem6 = New DevComponents.DotNetBar.SuperTabItem()
@@ -197,7 +197,7 @@ Partial Class frm_Main
         Me.SuperTabControl1.Controls.Add(Me.SuperTabControlPanel3)
         Me.SuperTabControl1.Controls.Add(Me.reportPnl)
         Me.SuperTabControl1.Controls.Add(Me.SuperTabControlPanel1)
-        Me.SuperTabControl1.Controls.Add(Me.UserPnl)
+        Me.SuperTabControl1.Controls.Add(Me.aboutPnl)
         Me.SuperTabControl1.Controls.Add(Me.SuperTabControlPanel5)
         Me.SuperTabControl1.Controls.Add(Me.SuperTabControlPanel2)
         Me.SuperTabControl1.Controls.Add(Me.SuperTabControlPanel4)
@@ -232,19 +232,19 @@ Partial Class frm_Main
         Me.SuperTabItem4.Symbol = ChrW(&HF084)
         Me.SuperTabItem4.Text = "RFID"
         '
-        'UserPnl
+        'aboutPnl
         '
-        Me.UserPnl.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.UserPnl.Location = New System.Drawing.Point(0, 43)
-        Me.UserPnl.Margin = New System.Windows.Forms.Padding(4)
-        Me.UserPnl.Name = "UserPnl"
-        Me.UserPnl.Size = New System.Drawing.Size(1265, 452)
-        Me.UserPnl.TabIndex = 1
-        Me.UserPnl.TabItem = Me.SuperTabItem1
+        Me.aboutPnl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.aboutPnl.Location = New System.Drawing.Point(0, 43)
+        Me.aboutPnl.Margin = New System.Windows.Forms.Padding(4)
+        Me.aboutPnl.Name = "aboutPnl"
+        Me.aboutPnl.Size = New System.Drawing.Size(1265, 452)
+        Me.aboutPnl.TabIndex = 1
+        Me.aboutPnl.TabItem = Me.SuperTabItem1
         '
         'SuperTabItem1
         '
-        Me.SuperTabItem1.AttachedControl = Me.UserPnl
+        Me.SuperTabItem1.AttachedControl = Me.aboutPnl
         Me.SuperTabItem1.GlobalItem = False
         Me.SuperTabItem1.Name = "SuperTabItem1"
         Me.SuperTabItem1.Symbol = ChrW(&HF015)
@@ -401,7 +401,7 @@ Partial Class frm_Main
     Friend WithEvents SuperTabControl1 As DevComponents.DotNetBar.SuperTabControl
     Friend WithEvents reportPnl As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents reportTool As DevComponents.DotNetBar.SuperTabItem
-    Friend WithEvents UserPnl As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents aboutPnl As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Timer1 As System.Windows.Forms.Timer

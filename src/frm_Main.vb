@@ -25,15 +25,14 @@ Public Class frm_Main
         ' KeyPreview lets this form's KeyDown see keys before the focused control inside a tab's
         ' hosted form, so Escape, Alt+F4 and Ctrl+O are caught on every tab.
         Me.KeyPreview = True
-        ' Panel names don't match their tabs: SuperTabControlPanel5 belongs to the User tab and
-        ' UserPnl to the About tab.
+        ' Panel numbers don't follow the tabs: SuperTabControlPanel5 belongs to the User tab.
         FormShow(frm_User, SuperTabControlPanel5)
         FormShow(frm_UALT, SuperTabControlPanel1)
         FormShow(frm_Register, SuperTabControlPanel2)
         FormShow(frm_RFID, SuperTabControlPanel3)
         FormShow(frm_Report, reportPnl)
         FormShow(frm_SendSMS, SuperTabControlPanel4)
-        FormShow(frm_About, UserPnl)
+        FormShow(frm_About, aboutPnl)
 
 
     End Sub
