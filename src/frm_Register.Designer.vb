@@ -55,7 +55,7 @@ Partial Class frm_Register
         Me.OFD = New System.Windows.Forms.OpenFileDialog()
         Me.ComboItem2 = New DevComponents.Editors.ComboItem()
         Me.ComboItem3 = New DevComponents.Editors.ComboItem()
-        Me.DGViewUser = New System.Windows.Forms.DataGridView()
+        Me.DGView = New System.Windows.Forms.DataGridView()
         Me.xid = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.id_no = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.fname = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -71,7 +71,7 @@ Partial Class frm_Register
         Me.Panel2.SuspendLayout()
         CType(Me.dtpBdate, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.DGViewUser, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DGView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'ToolStrip2
@@ -506,18 +506,18 @@ Partial Class frm_Register
         '
         Me.ComboItem3.Text = "Admin"
         '
-        'DGViewUser
+        'DGView
         '
-        Me.DGViewUser.BackgroundColor = System.Drawing.Color.WhiteSmoke
-        Me.DGViewUser.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DGViewUser.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.xid, Me.id_no, Me.fname, Me.lname, Me.gender, Me.role, Me.parent_number, Me.grade, Me.room, Me.section, Me.status})
-        Me.DGViewUser.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DGViewUser.Location = New System.Drawing.Point(0, 39)
-        Me.DGViewUser.Margin = New System.Windows.Forms.Padding(4)
-        Me.DGViewUser.Name = "DGViewUser"
-        Me.DGViewUser.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DGViewUser.Size = New System.Drawing.Size(1221, 309)
-        Me.DGViewUser.TabIndex = 1332
+        Me.DGView.BackgroundColor = System.Drawing.Color.WhiteSmoke
+        Me.DGView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DGView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.xid, Me.id_no, Me.fname, Me.lname, Me.gender, Me.role, Me.parent_number, Me.grade, Me.room, Me.section, Me.status})
+        Me.DGView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DGView.Location = New System.Drawing.Point(0, 39)
+        Me.DGView.Margin = New System.Windows.Forms.Padding(4)
+        Me.DGView.Name = "DGView"
+        Me.DGView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DGView.Size = New System.Drawing.Size(1221, 309)
+        Me.DGView.TabIndex = 1332
         '
         'xid
         '
@@ -591,7 +591,7 @@ Partial Class frm_Register
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1221, 534)
-        Me.Controls.Add(Me.DGViewUser)
+        Me.Controls.Add(Me.DGView)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.ToolStrip2)
         Me.Margin = New System.Windows.Forms.Padding(4)
@@ -602,7 +602,7 @@ Partial Class frm_Register
         Me.Panel2.ResumeLayout(False)
         CType(Me.dtpBdate, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DGViewUser, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DGView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -640,7 +640,7 @@ Partial Class frm_Register
     Friend WithEvents ComboItem5 As DevComponents.Editors.ComboItem
     Friend WithEvents ComboItem6 As DevComponents.Editors.ComboItem
     Friend WithEvents txtParentNo As DevComponents.DotNetBar.Controls.MaskedTextBoxAdv
-    Friend WithEvents DGViewUser As System.Windows.Forms.DataGridView
+    Friend WithEvents DGView As System.Windows.Forms.DataGridView
     Friend WithEvents xid As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents id_no As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents fname As System.Windows.Forms.DataGridViewTextBoxColumn

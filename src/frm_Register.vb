@@ -1,6 +1,6 @@
 Imports MySql.Data.MySqlClient
 Public Class frm_Register
-    Dim userId As String
+    Dim registrationId As String
     Private Sub frm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
@@ -9,8 +9,8 @@ Public Class frm_Register
     End Sub
 
     Private Sub frm_Register_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        GridViewSettings(DGViewUser)
-        DGViewUser.Columns("status").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        GridViewSettings(DGView)
+        DGView.Columns("status").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
         resetall()
     End Sub
     Sub txtclr()
@@ -62,24 +62,24 @@ Public Class frm_Register
             Using sda As MySqlDataAdapter = New MySqlDataAdapter(SQL, con)
                 DataParameter(sda, "@txt", "%" & txtSearch.Text & "%")
                 sda.Fill(ds)
-                DGViewUser.DataSource = ds.Tables(0)
+                DGView.DataSource = ds.Tables(0)
             End Using
         End Using
     End Sub
-    Private Sub DGViewUser_Click(sender As Object, e As EventArgs) Handles DGViewUser.Click
+    Private Sub DGView_Click(sender As Object, e As EventArgs) Handles DGView.Click
         dgvClick()
     End Sub
 
-    Private Sub DGViewUser_SelectionChanged(sender As Object, e As EventArgs) Handles DGViewUser.SelectionChanged
+    Private Sub DGView_SelectionChanged(sender As Object, e As EventArgs) Handles DGView.SelectionChanged
         dgvClick()
     End Sub
     Sub dgvClick()
         Try
-            If DGViewUser.SelectedRows.Count = 0 Then
+            If DGView.SelectedRows.Count = 0 Then
                 Exit Sub
             End If
-            Module1.i = DGViewUser.SelectedRows(0).Index
-            userId = DGViewUser.Rows.Item(Module1.i).Cells("xid").Value.ToString
+            Module1.i = DGView.SelectedRows(0).Index
+            registrationId = DGView.Rows.Item(Module1.i).Cells("xid").Value.ToString
             loadtxt()
             btnEdit.Enabled = True
             btnRefresh.Enabled = True
@@ -96,7 +96,7 @@ Public Class frm_Register
     Sub loadtxt()
         ds = New DataSet
         Using sda As MySqlDataAdapter = New MySqlDataAdapter("SELECT * FROM registrations  WHERE id=@id", con)
-            DataParameter(sda, "@id", userId)
+            DataParameter(sda, "@id", registrationId)
             sda.Fill(ds)
         End Using
         ' If no row is found, the fields keep their previous values.
@@ -149,7 +149,7 @@ Public Class frm_Register
                 DataParameter(sda, "@section", txtSection.Text)
                 DataParameter(sda, "@mname", txtMname.Text)
                 ' @id is bound for both statements, but only the UPDATE text refers to it.
-                DataParameter(sda, "@id", userId)
+                DataParameter(sda, "@id", registrationId)
                 ' Fill executes the INSERT or UPDATE through the adapter. The DataSet gets no
                 ' rows.
                 sda.Fill(ds)
@@ -200,7 +200,7 @@ Public Class frm_Register
         Using ds As DataSet = New DataSet
             Using sda As MySqlDataAdapter = New MySqlDataAdapter("UPDATE registrations SET status=@status WHERE id=@id", con)
                 DataParameter(sda, "@status", btnAcDeative.Text)
-                DataParameter(sda, "@id", userId)
+                DataParameter(sda, "@id", registrationId)
                 sda.Fill(ds)
             End Using
         End Using

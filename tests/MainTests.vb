@@ -29,7 +29,7 @@ Public Class MainTests
     <Fact>
     Public Sub ChangePasswordChangesOnlyTheLoggedInUser()
         Run(Sub(forms)
-                forms.frm_Register.DGViewUser.Rows(0).Selected = True
+                forms.frm_Register.DGView.Rows(0).Selected = True
                 forms.frm_User.DGViewUser.Rows(0).Selected = True
             End Sub)
         Dim changePassword = Sub(oldPassword As String, newPassword As String, retyped As String)

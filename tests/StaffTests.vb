@@ -86,16 +86,16 @@ Public Class StaffTests
         Run(Sub(forms)
                 Dim f = forms.frm_Register
                 f.txtSearch.Text = "Luis"
-                f.DGViewUser.ClearSelection()
-                f.DGViewUser.Rows(0).Selected = True
+                f.DGView.ClearSelection()
+                f.DGView.Rows(0).Selected = True
                 Assert.Equal("2011-03-05", f.dtpBdate.Text)
                 PrivateControl(f, "btnEdit").PerformClick()
                 f.txtRoom.Text = "C"
                 f.cboRole.SelectedIndex = 1
                 PrivateControl(f, "btnEdit").PerformClick()
                 f.txtSearch.Text = "Luis"
-                f.DGViewUser.ClearSelection()
-                f.DGViewUser.Rows(0).Selected = True
+                f.DGView.ClearSelection()
+                f.DGView.Rows(0).Selected = True
                 PrivateControl(f, "btnAcDeative").PerformClick()
             End Sub)
         Assert.Equal("C Teacher Deactive", String.Join(" ", Query("SELECT room,role,status FROM registrations WHERE fname='Luis'").Rows(0).ItemArray))
