@@ -201,7 +201,7 @@ Public Class frm_Attendance
         Try
             ' Recomputes total_work for rows with ids 3000 to 4000 that have both times set.
             ds = Execute("SELECT id,time_in_work,time_out_work FROM attendance_time WHERE time_in_work<>'' AND  time_out_work<>''  AND   id BETWEEN 3000 AND 4000  ")
-            For i As Integer = 0 To (ds.Tables(0).Rows.Count - 1)
+            For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 dtpWorkIn.Value = (xdate & " " & Format(ds.Tables(0).Rows(i)("time_in_work"), "hh:mm:ss tt"))
                 dtpWorkOut.Value = (xdate & " " & Format(ds.Tables(0).Rows(i)("time_out_work"), "hh:mm:ss tt"))
                 compute_work(ds.Tables(0).Rows(i)("id"))
@@ -258,9 +258,9 @@ Public Class frm_Attendance
                     If Val(txtminsTAR.Text) >= 60 Then
                         ' Whole hours by integer division. Example: 90 minutes gives "01", which
                         ' leaves 30 minutes.
-                        txthrsTAR.Text = Format((Val(txtminsTAR.Text) \ 60), "00")
-                        txtminsTAR.Text = Format((Val(txtminsTAR.Text) - (Val(txthrsTAR.Text) * 60)), "00")
-                        txthrsTAR.Text = Format((Val(txthrsTARHRS.Text) + Val(txthrsTAR.Text)), "00")
+                        txthrsTAR.Text = Format(Val(txtminsTAR.Text) \ 60, "00")
+                        txtminsTAR.Text = Format(Val(txtminsTAR.Text) - (Val(txthrsTAR.Text) * 60), "00")
+                        txthrsTAR.Text = Format(Val(txthrsTARHRS.Text) + Val(txthrsTAR.Text), "00")
                     Else
                         txthrsTAR.Text = Format(Val(txthrsTARHRS.Text), "00")
                     End If
@@ -290,9 +290,9 @@ Public Class frm_Attendance
                 End If
                 txtminsTAR.Text = Val(txtminsTAR.Text) + 30
                 If Val(txtminsTAR.Text) >= 60 Then
-                    txthrsTAR.Text = Format((Val(txtminsTAR.Text) / 60), "00")
-                    txtminsTAR.Text = Format((Val(txtminsTAR.Text) - (Val(txthrsTAR.Text) * 60)), "00")
-                    txthrsTAR.Text = Format((Val(txthrsTARHRS.Text) + Val(txthrsTAR.Text)), "00")
+                    txthrsTAR.Text = Format(Val(txtminsTAR.Text) / 60, "00")
+                    txtminsTAR.Text = Format(Val(txtminsTAR.Text) - (Val(txthrsTAR.Text) * 60), "00")
+                    txthrsTAR.Text = Format(Val(txthrsTARHRS.Text) + Val(txthrsTAR.Text), "00")
                 Else
                     txthrsTAR.Text = Format(Val(txthrsTARHRS.Text), "00")
                 End If
@@ -368,10 +368,10 @@ Public Class frm_Attendance
             tarmins = Val(txtminsTAR.Text)
 
             ' The seconds are always 0, so each total ends in ":00".
-            WLhrs = Format((workhrs), "00") & ":" & Format((workMins), "00") & ":" & Format((seconds), "00")
-            OTtotal = Format((othrs), "00") & ":" & Format((otMins), "00") & ":" & Format((seconds), "00")
-            UTtotal = Format((uthrs), "00") & ":" & Format((utMins), "00") & ":" & Format((seconds), "00")
-            TARtotal = Format((tarhrs), "00") & ":" & Format((tarmins), "00") & ":" & Format((seconds), "00")
+            WLhrs = Format(workhrs, "00") & ":" & Format(workMins, "00") & ":" & Format(seconds, "00")
+            OTtotal = Format(othrs, "00") & ":" & Format(otMins, "00") & ":" & Format(seconds, "00")
+            UTtotal = Format(uthrs, "00") & ":" & Format(utMins, "00") & ":" & Format(seconds, "00")
+            TARtotal = Format(tarhrs, "00") & ":" & Format(tarmins, "00") & ":" & Format(seconds, "00")
 
             Execute("UPDATE attendance_time SET total_work='" & WLhrs & "'  " & _
                     " WHERE id='" & xid & "' ")
@@ -385,7 +385,7 @@ Public Class frm_Attendance
     ''' </summary>
     Sub genAbsent()
         ds = Execute("SELECT * FROM employee")
-        For ctr = 0 To (ds.Tables(0).Rows.Count) - 1
+        For ctr = 0 To ds.Tables(0).Rows.Count - 1
             employee_id = ds.Tables(0).Rows(ctr)("id")
             ds1 = Execute("SELECT * FROM attendance_time WHERE employee_id='" & employee_id & "' AND attendance_date='" & Date.Now.ToString("yyyy-MM-dd") & "' ")
             If ds1.Tables(0).Rows.Count <> 0 Then
@@ -429,7 +429,7 @@ Public Class frm_Attendance
                     DataParameter(adapter, "@date_time", "%" & Date.Now.ToString("yyyy-MM-dd") & "%")
                     adapter.Fill(data)
                     Dim listitem As ListViewItem
-                    For ctr = 0 To (data.Tables(0).Rows.Count) - 1
+                    For ctr = 0 To data.Tables(0).Rows.Count - 1
                         listitem = New ListViewItem
                         listitem.Text = data.Tables(0).Rows(ctr).Item(0)
                         listitem.SubItems.Add(data.Tables(0).Rows(ctr).Item(1).ToString())
@@ -511,7 +511,6 @@ Public Class frm_Attendance
         Try
             Dim MyMailMessage As System.Net.Mail.MailMessage
             Dim SMTP As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient()
-            MyMailMessage = New System.Net.Mail.MailMessage()
             SMTP.UseDefaultCredentials = False
             SMTP.Credentials = New System.Net.NetworkCredential("hris@attendance-mail.example", "YOUR_SMTP_PASSWORD")
             SMTP.Port = 587
@@ -550,7 +549,7 @@ Public Class frm_Attendance
             'put here ang START and END DATE para nya sa attendance_time.
             ds = Execute( _
                 "SELECT  * FROM  attendance_time WHERE time_in_work<>'' AND  time_out_work<>'' AND   id BETWEEN 1000 AND 3758  ")
-            For i As Integer = 0 To (ds.Tables(0).Rows.Count - 1)
+            For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 employee_ids = ds.Tables(0).Rows(i)("employee_id")
                 attendance_id = ds.Tables(0).Rows(i)("id")
                 date_time = Format(ds.Tables(0).Rows(i)("attendance_date"), "yyyy-MM-dd")

@@ -3,12 +3,12 @@ Public Class frm_Main
     Private Sub frm_Main_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
-                If (MsgBox("Do you really want to exit?", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Exit Application?") = MsgBoxResult.Ok) = True Then
+                If MsgBox("Do you really want to exit?", MsgBoxStyle.OkCancel + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Exit Application?") = MsgBoxResult.Ok Then
                     Me.Close()
                 End If
         End Select
 
-        If ((e.Alt = True And e.KeyCode = Keys.F4)) = True Then
+        If e.Alt = True And e.KeyCode = Keys.F4 Then
             e.Handled = True
             MessageBox.Show("Invalid key selection.")
             Exit Sub
@@ -71,7 +71,7 @@ Public Class frm_Main
             .Filter = "SQL (*.sql) |*.sql"
             .Title = "Backup Sql"
             ' hh is the 12-hour clock and tt adds AM or PM, so 15:05:09 becomes 030509PM.
-            .FileName = "Backup " + Format(Date.Now, "yyyyMMddhhmmsstt").ToString + ".sql"
+            .FileName = "Backup " + Format(Date.Now, "yyyyMMddhhmmsstt") + ".sql"
         End With
         Dim conn As MySql.Data.MySqlClient.MySqlConnection
         Dim cmd As MySql.Data.MySqlClient.MySqlCommand

@@ -19,7 +19,7 @@ Public Class  frm_RFID
             Using dts = New MySqlDataAdapter(SQL, con)
                 DataParameter(dts, "@txt", "%" & txtSearch.Text & "%")
                 dts.Fill(ds)
-                DGView.DataSource = (ds.Tables(0))
+                DGView.DataSource = ds.Tables(0)
             End Using
         End Using
     End Sub

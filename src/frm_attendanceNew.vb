@@ -210,7 +210,7 @@ Public Class frm_attendanceNew
         ' Gets the text in the serial port's buffer.
         Dim myString As String = SerialPort.ReadExisting()
         ' Calls our delegate to add the text to the text box on the UI thread.
-        Invoke(myD1, New Object() {[myString]})
+        Invoke(myD1, New Object() {myString})
     End Sub
     Public Sub myShowStringMethod(myString As String)
         ' xString sends reader text to whichever form is taking tags. KeyDown sets it to
@@ -224,10 +224,10 @@ Public Class frm_attendanceNew
     Sub connectRFID()
         txtRFID.Text = ""
         If SerialPort.IsOpen = True Then
-            SerialPort.Write(("1-"))
+            SerialPort.Write("1-")
         Else
             ConnectSerial()
-            If SerialPort.IsOpen Then SerialPort.Write(("1-")) Else MsgBox("Port not available")
+            If SerialPort.IsOpen Then SerialPort.Write("1-") Else MsgBox("Port not available")
         End If
     End Sub
     Private Sub btnConnectRFID_Click(sender As Object, e As EventArgs) Handles btnConnectRFID.Click
